@@ -160,9 +160,4 @@ Public MustInherit Class App
         Answer("OK")
         Finish(Pending)
     End Sub
-
-    ''' <summary>Reads a private field of FormMain, for rules that show nowhere on screen.</summary>
-    Protected Function Field(ByVal name As String) As Object
-        Return [On](Function() GetType(FormMain).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Main))
-    End Function
 End Class
