@@ -56,13 +56,17 @@ Public MustInherit Class App
         Main.Invoke(work)
     End Sub
 
-    ''' <summary>Starts a click that may open modal dialogs; Finish waits for its handler.</summary>
+    ''' <summary>Starts work that may open modal dialogs; Finish waits for it.</summary>
+    Protected Function Begin(ByVal work As Action) As IAsyncResult
+        Return Main.BeginInvoke(work)
+    End Function
+
     Protected Function Click(ByVal target As Button) As IAsyncResult
-        Return Main.BeginInvoke(New Action(AddressOf target.PerformClick))
+        Return Begin(AddressOf target.PerformClick)
     End Function
 
     Protected Function Click(ByVal target As ToolStripItem) As IAsyncResult
-        Return Main.BeginInvoke(New Action(AddressOf target.PerformClick))
+        Return Begin(AddressOf target.PerformClick)
     End Function
 
     Protected Sub Finish(ByVal pending As IAsyncResult)

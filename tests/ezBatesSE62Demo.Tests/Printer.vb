@@ -46,6 +46,20 @@ Public Module Printer
         Return String.Join(" ", page.Select(Function(w) w.Text))
     End Function
 
+    ''' <summary>Writes a PDF file with one letter-size page (612 by 792 points) for each text.</summary>
+    Public Sub MakePdf(ByVal file As String, ByVal ParamArray pageTexts As String())
+        Using Document As New PdfSharpCore.Pdf.PdfDocument()
+            For Each PageText In pageTexts
+                Dim Page = Document.AddPage()
+                Page.Size = PdfSharpCore.PageSize.Letter
+                Using Graphics = PdfSharpCore.Drawing.XGraphics.FromPdfPage(Page)
+                    Graphics.DrawString(PageText, New PdfSharpCore.Drawing.XFont("Arial", 20), PdfSharpCore.Drawing.XBrushes.Black, 200, 300)
+                End Using
+            Next
+            Document.Save(file)
+        End Using
+    End Sub
+
     Private Function Run(ByVal program As String, ByVal arguments As String) As String
         Dim Info As New ProcessStartInfo(program, arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True}
         Using P = Process.Start(Info)
