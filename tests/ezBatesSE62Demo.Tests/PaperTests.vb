@@ -20,7 +20,7 @@ Public Class PaperTests
     End Sub
 
     <Fact>
-    Public Sub PrintNextOnLegalPaperStampsHigherUpThanOnLetterPaper()
+    Public Sub PrintNextOnLegalPaperKeepsTheStampsDistanceFromTheBottom()
         Paper()
         SetText(Main.MaskedTextBoxInchesFromBottom, "0800")
         Dim Letter = Printed(AddressOf PrintNext).Single().First().Y
