@@ -4,6 +4,7 @@
 # PDF file (the Out folder of /etc/cups/cups-pdf.conf, $HOME/PDF by default). Running it again
 # does no harm.
 set -e
+mkdir -p /run/cups
 pgrep -x cupsd >/dev/null || cupsd
 for i in $(seq 1 20); do lpstat -r 2>/dev/null | grep -q "is running" && break; sleep 0.5; done
 lpstat -p PDF >/dev/null 2>&1 || lpadmin -p PDF -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd -E

@@ -10,7 +10,7 @@ End Class
 
 ''' <summary>Reads back the pages that the stand-in printer (cups-pdf) writes to $HOME/PDF, and PDF files.</summary>
 Public Module Printer
-    Private ReadOnly Folder As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+    Private ReadOnly Folder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
 
     ''' <summary>Runs a print job and returns the words of each page printed by it.</summary>
     Public Function Printed(ByVal job As Action) As List(Of List(Of Word))
