@@ -34,11 +34,11 @@ Public Class PdfTests
         Return Pending
     End Function
 
-    Private Function SaveAs(ByVal target As Object, ByVal fileName As String) As String
-        Dim Pending = If(TypeOf target Is Button, Click(CType(target, Button)), Click(CType(target, ToolStripItem)))
+    ''' <summary>Answers the save dialog that a started click opens and returns the closing message.</summary>
+    Private Function SaveAs(ByVal pending As IAsyncResult, ByVal fileName As String) As String
         ChooseFiles(fileName, "Save")
         Dim Shown = Message()
-        Finish(Pending)
+        Finish(pending)
         Return Shown
     End Function
 
@@ -75,7 +75,7 @@ Public Class PdfTests
     Public Sub SaveCleanCopyMergesTheListedFilesInOrder()
         AddFiles(2, 3)
         Dim Output = Path.Combine(Folder, "clean.pdf")
-        Assert.Equal("5 Pages Stored As A Clean Copy Of Merged PDF Files In " & vbCrLf & Output, SaveAs(Main.SaveCleanCopyOfMergedPDFFilesToolStripMenuItem, Output))
+        Assert.Equal("5 Pages Stored As A Clean Copy Of Merged PDF Files In " & vbCrLf & Output, SaveAs(Click(Main.SaveCleanCopyOfMergedPDFFilesToolStripMenuItem), Output))
         Dim Pages = Read(Output)
         Assert.Equal({"A1", "A2", "B1", "B2", "B3"}, Pages.Select(Function(p) p.Single(Function(w) w.X = 200).Text))
         Assert.Equal({"A", "B"}, Listed())
@@ -90,7 +90,7 @@ Public Class PdfTests
                  Main.RadioButtonRightEdgeEven.Checked = True
              End Sub)
         Dim Output = Path.Combine(Folder, "numbered.pdf")
-        Assert.Equal("5 Pages Numbered And Stored As Merged PDF File In " & vbCrLf & Output, SaveAs(Main.ButtonSaveProjectAsNewPDFFile, Output))
+        Assert.Equal("5 Pages Numbered And Stored As Merged PDF File In " & vbCrLf & Output, SaveAs(Click(Main.ButtonSaveProjectAsNewPDFFile), Output))
         Dim Pages = Read(Output)
         Assert.Equal(5, Pages.Count)
         For Number = 1 To 5
