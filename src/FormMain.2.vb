@@ -34,21 +34,20 @@ Partial Public Class FormMain
     End Sub
 
     Private Sub FormMain_HelpButtonClicked(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.HelpButtonClicked
-        ' The help path is built from the current working directory, so the help files must be in
-        ' that directory when this is clicked.
-        Help.ShowHelp(Me, Environment.CurrentDirectory & "\ezBatesHelp.htm")
+        ' The help pages are looked up beside the program, whatever the working directory is.
+        Help.ShowHelp(Me, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ezBatesHelp.htm"))
     End Sub
 
     Private Sub AboutEzBAtesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutEzBAtesToolStripMenuItem.Click
-        Help.ShowHelp(Me, Environment.CurrentDirectory & "\About.htm")
+        Help.ShowHelp(Me, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "About.htm"))
     End Sub
 
     Private Sub EzBatesHelpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EzBatesHelpToolStripMenuItem.Click
-        Help.ShowHelp(Me, Environment.CurrentDirectory & "\ezBatesHelp.htm")
+        Help.ShowHelp(Me, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ezBatesHelp.htm"))
     End Sub
 
     Private Sub UsersGuideToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UsersGuideToolStripMenuItem.Click
-        Help.ShowHelp(Me, Environment.CurrentDirectory & "\UserGuide.htm")
+        Help.ShowHelp(Me, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "UserGuide.htm"))
     End Sub
 
 

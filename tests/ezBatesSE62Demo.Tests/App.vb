@@ -15,7 +15,7 @@ Public MustInherit Class App
 
     Protected Sub New()
         Dim Shown As New ManualResetEventSlim()
-        ' The start command runs the program from its output folder, where the help pages are.
+        ' The start command runs the program from its output folder.
         Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
         UiThread = New Thread(
             Sub()

@@ -38,6 +38,8 @@ Public Class StartTests
         Loop
         Environment.SetEnvironmentVariable("MONO_HELP_VIEWER", Path.Combine(Viewer, "stubs", "helpviewer.sh"))
 
+        ' A file dialog or a shortcut may leave another working folder.
+        Environment.CurrentDirectory = Folder
         Finish(Click(Main.EzBatesHelpToolStripMenuItem))
         Finish(Click(Main.AboutEzBAtesToolStripMenuItem))
         Finish(Click(Main.UsersGuideToolStripMenuItem))
