@@ -491,6 +491,7 @@ Partial Public Class FormMain
         'So numbers stamped at left, right or centre with same effort - but 0,0 defined only by where stamp is placed on the laser printer
         SetLocationNumbersXY()
         e.Graphics.DrawString(OutputString, Drawfont, brush, Drawpoint)
+        brush.Dispose()
     End Sub
 
     ''' <summary>
@@ -509,6 +510,7 @@ Partial Public Class FormMain
         TextWidth = TextSize.Width
         SetLocationNumbersXY()
         e.Graphics.DrawString(OutputString, Drawfont, brush, Drawpoint)
+        brush.Dispose()
         BeginningPageNumber = BeginningPageNumber + PageNumberIncrement
         TempString = Str(BeginningPageNumber)
         BeginningPageNumberAsString = Trim(TempString)
@@ -551,6 +553,7 @@ Partial Public Class FormMain
         Drawpoint.Y = Convert.ToSingle(((50 + ((LabelRowNumber - 1) * LabelHeightInPixels)) + ((LabelHeightInPixels) / 2.0) - (FontHeightPrinter / 2.0F)) _
             - TopMargin)
         e.Graphics.DrawString(OutputString, Drawfont, brush, Drawpoint)
+        brush.Dispose()
 
         ' Each call prints one page with one label, since HasMorePages is never set. The number is
         ' held within 1 to 999999. EndingPageNumber is dragged along once it is passed, so the

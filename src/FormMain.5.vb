@@ -92,6 +92,7 @@ Partial Public Class FormMain
             'Print all pages in document.  
             e.HasMorePages = False
 
+            SolidBrush1.Dispose()
             Exit Sub
             '*********************************************************************************
             'End of SINGLE PAGE Processing
@@ -295,6 +296,7 @@ Partial Public Class FormMain
         '*********************************************************************************
         'End of REGULAR PAGE Processing
         '*********************************************************************************
+        SolidBrush1.Dispose()
     End Sub
     'This is so it only prints as many lables as you say along with both the alpha numeric and demographic labeling
     Private Sub PrintDocument10_PrintPage(sender As Object, e As PrintPageEventArgs) Handles PrintDocument10.PrintPage
@@ -363,6 +365,7 @@ Partial Public Class FormMain
             'Print all pages in document.  
             e.HasMorePages = False
 
+            SolidBrush1.Dispose()
             Exit Sub
             '*********************************************************************************
             'End of SINGLE PAGE Processing
@@ -551,6 +554,7 @@ Partial Public Class FormMain
         '*********************************************************************************
         'End of REGULAR PAGE Processing
         '*********************************************************************************
+        SolidBrush1.Dispose()
     End Sub
     ''' <summary>
     ''' Prints one label per page, counting down by the increment. It asks for another page until
@@ -580,6 +584,7 @@ Partial Public Class FormMain
 
         'Draw to printer.
         e.Graphics.DrawString(OutputString, Drawfont, SolidBrush1, Drawpoint)
+        SolidBrush1.Dispose()
 
         'Get next label and setup.
         BeginningPageNumber = BeginningPageNumber - PageNumberIncrement
@@ -639,6 +644,7 @@ Partial Public Class FormMain
 
         'Draw to printer.
         e.Graphics.DrawString(OutputString, Drawfont, SolidBrush1, Drawpoint)
+        SolidBrush1.Dispose()
 
         'If upper case.
         Select Case BeginningPageLetterAsInteger
@@ -818,6 +824,7 @@ Partial Public Class FormMain
 
         'Draw to printer.
         e.Graphics.DrawString(OutputString, Drawfont, SolidBrush1, Drawpoint)
+        SolidBrush1.Dispose()
 
         'Get next label and setup.
         BeginningPageLetterAsInteger = BeginningPageLetterAsInteger + PageNumberIncrement
@@ -884,6 +891,7 @@ Partial Public Class FormMain
 
         'Draw to printer.
         e.Graphics.DrawString(OutputString, Drawfont, SolidBrush1, Drawpoint)
+        SolidBrush1.Dispose()
 
         'Get next label and setup.
         BeginningPageLetterAsInteger = BeginningPageLetterAsInteger - PageNumberIncrement

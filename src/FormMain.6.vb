@@ -58,11 +58,12 @@ Partial Public Class FormMain
                     ElseIf BeginningPageLetterAsInteger < 65 Then
                         ' Below the start of the alphabet: if the range was just A, the new start
                         ' becomes A plus the increment (B for an increment of 1). Otherwise only
-                        ' the box is set to A and counting turns upward.
+                        ' the box is set to A. Either way counting turns upward, as the Z case
+                        ' mirrors.
                         If EndingPageLetterAsInteger = 65 Then
                             BeginningPageLetterAsInteger = 65 + PageNumberIncrement
                             MaskedTextBoxBeginningPageNumber.Text = Chr(BeginningPageLetterAsInteger)
-                            IncreaseNumberFlag = False
+                            IncreaseNumberFlag = True
                         Else
                             MaskedTextBoxBeginningPageNumber.Text = "A"
                             IncreaseNumberFlag = True
@@ -84,7 +85,7 @@ Partial Public Class FormMain
                         If EndingPageLetterAsInteger = 97 Then
                             BeginningPageLetterAsInteger = 97 + PageNumberIncrement
                             MaskedTextBoxBeginningPageNumber.Text = Chr(BeginningPageLetterAsInteger)
-                            IncreaseNumberFlag = False
+                            IncreaseNumberFlag = True
                         Else
                             MaskedTextBoxBeginningPageNumber.Text = "a"
                             IncreaseNumberFlag = True
@@ -108,6 +109,7 @@ Partial Public Class FormMain
             ' A single-letter run never prints a second page.
             e.HasMorePages = False
 
+            Drawbrush.Dispose()
             Exit Sub
         End If
 
@@ -222,6 +224,7 @@ Partial Public Class FormMain
                 LabelColumnNumber = 1
             End If
         End If
+        Drawbrush.Dispose()
     End Sub
 
     ''' <summary>
@@ -261,7 +264,7 @@ Partial Public Class FormMain
                         If EndingPageLetterAsInteger = 65 Then
                             BeginningPageLetterAsInteger = 65 + PageNumberIncrement
                             MaskedTextBoxBeginningPageNumber.Text = Chr(BeginningPageLetterAsInteger)
-                            IncreaseNumberFlag = False
+                            IncreaseNumberFlag = True
                         Else
                             MaskedTextBoxBeginningPageNumber.Text = "A"
                             IncreaseNumberFlag = True
@@ -283,7 +286,7 @@ Partial Public Class FormMain
                         If EndingPageLetterAsInteger = 97 Then
                             BeginningPageLetterAsInteger = 97 + PageNumberIncrement
                             MaskedTextBoxBeginningPageNumber.Text = Chr(BeginningPageLetterAsInteger)
-                            IncreaseNumberFlag = False
+                            IncreaseNumberFlag = True
                         Else
                             MaskedTextBoxBeginningPageNumber.Text = "a"
                             IncreaseNumberFlag = True
@@ -301,6 +304,7 @@ Partial Public Class FormMain
             End If
 
             e.HasMorePages = False
+            Drawbrush.Dispose()
             Exit Sub
         End If
 
@@ -393,6 +397,7 @@ Partial Public Class FormMain
                 LabelColumnNumber = 1
             End If
         End If
+        Drawbrush.Dispose()
     End Sub
 
 #End Region

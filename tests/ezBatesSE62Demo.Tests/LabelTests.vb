@@ -73,6 +73,24 @@ Public Class LabelTests
     End Sub
 
     <Theory>
+    <InlineData(1, "C")>
+    <InlineData(2, "C")>
+    <InlineData(1, "c")>
+    <InlineData(2, "c")>
+    Public Sub PrintAllOfASingleLetterTurnsUpwardAtA(ByVal number As Integer, ByVal third As String)
+        Dim Second = Chr(Asc(third) - 1), First = Chr(Asc(third) - 2)
+        ' C to B leaves A counting down; A alone then wraps to B and must count up from there.
+        Sheet(number, third, Second)
+        Dim Pages = Printed(Sub()
+                                PrintLabels(Main.ButtonPrintAll, 1)
+                                PrintLabels(Main.ButtonPrintAll, 1)
+                                PrintLabels(Main.ButtonPrintAll, 1)
+                            End Sub)
+        Assert.Equal({third, Second, First, Second}, Pages.SelectMany(Function(p) p).Where(Function(w) w.Text <> "Demo").Select(Function(w) w.Text))
+        Assert.Equal(third, Text(Main.MaskedTextBoxBeginningPageNumber))
+    End Sub
+
+    <Theory>
     <InlineData(1, "80")>
     <InlineData(2, "80")>
     <InlineData(3, "30")>
