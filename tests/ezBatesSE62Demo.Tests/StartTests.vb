@@ -28,15 +28,10 @@ Public Class StartTests
     Public Sub HelpItemsHandTheViewerAnExistingPage()
         Dim Folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
         Dim Opened = Path.Combine(Folder, "opened")
-        Dim Browser = Path.Combine(Folder, "browser")
-        File.WriteAllText(Browser, "#!/bin/sh" & vbLf & "echo ""$1"" >> """ & Opened & """" & vbLf)
-        Process.Start("chmod", "+x """ & Browser & """").WaitForExit()
-        Environment.SetEnvironmentVariable("BROWSER", Browser)
-        Dim Viewer = AppDomain.CurrentDomain.BaseDirectory
-        Do Until File.Exists(Path.Combine(Viewer, "stubs", "helpviewer.sh"))
-            Viewer = Path.GetDirectoryName(Viewer.TrimEnd("/"c))
-        Loop
-        Environment.SetEnvironmentVariable("MONO_HELP_VIEWER", Path.Combine(Viewer, "stubs", "helpviewer.sh"))
+        Dim Viewer = Path.Combine(Folder, "viewer")
+        File.WriteAllText(Viewer, "#!/bin/sh" & vbLf & "echo ""$1"" >> """ & Opened & """" & vbLf)
+        Process.Start("chmod", "+x """ & Viewer & """").WaitForExit()
+        Environment.SetEnvironmentVariable("MONO_HELP_VIEWER", Viewer)
 
         ' A file dialog or a shortcut may leave another working folder.
         Environment.CurrentDirectory = Folder
