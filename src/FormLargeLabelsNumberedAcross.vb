@@ -164,7 +164,7 @@ Public Class FormLargeLabelsNumberedAcross
         MaskedTextBox1.Text = "30"
     End Sub
 
-    Private Sub Form3_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FormLargeLabelsNumberedAcross_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
 End Class

@@ -173,7 +173,7 @@ Public Class FormLargeLabelsNumberedDown
         MaskedTextBox1.Text = "30"
     End Sub
 
-    Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormLargeLabelsNumberedDown_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 
