@@ -267,15 +267,15 @@ Partial Public Class FormMain
         ' moves up, negative moves down, and zero does nothing. Its text is converted to Integer
         ' and written back at the end, so a non-numeric entry throws here. An entry like "05"
         ' comes back as "5".
-        Dim JunkInteger As Integer                  'Holder for Number Digits Value
-        Dim IntegerNumberDigits As Integer          'Holds ABS Value of NumberDigits String
+        Dim SavedNumberFieldDigits As Integer       'Holder for Number Digits Value
+        Dim ShiftPositionValue As Integer           'Places to move, as Form2 put it in the Number Digits box
         Dim ItemSelected As Integer                 'Item Selected Index Value - Copy of Value
         Dim IndexBase As Integer                    'Index Value of Item Selected for Altering
 
         'Has a listbox item been selected?
         If (ListBoxPDFFilesInProject.SelectedIndex) > -1 Then
             'Yes - poll user for delete/move up/move down/cancel feature
-            JunkInteger = ComboBoxNumberFieldDigits.Text
+            SavedNumberFieldDigits = ComboBoxNumberFieldDigits.Text
             'Call to Form to poll user for deletion, move up, move down
             Form2.ShowDialog()
             'Delete Selected Item?
@@ -293,7 +293,7 @@ Partial Public Class FormMain
             'Move Selected Item Up?
             If Form2.DialogResult = DialogResult.No Then
                 'User decides to move item up list
-                IntegerNumberDigits = ComboBoxNumberFieldDigits.Text        'Store ABS Value of Item Selected
+                ShiftPositionValue = ComboBoxNumberFieldDigits.Text         'Store the shift value keyed in Form2
                 ' IndexBase stays at the original position while ItemSelected counts the steps.
                 ' Each step inserts a copy of the moving item one slot higher and removes the
                 ' original, so the item rises one place per step. Example: with A,B,C,D and D
@@ -301,19 +301,19 @@ Partial Public Class FormMain
                 IndexBase = ListBoxPDFFilesInProject.SelectedIndex          'Store Indexbase
                 ItemSelected = ListBoxPDFFilesInProject.SelectedIndex       'Make a copy of Items[] index for a cycle variable
                 'Is item moved up/moved down > 0?
-                If IntegerNumberDigits > 0 Then     'item moved up
+                If ShiftPositionValue > 0 Then     'item moved up
                     'Yes
                     'Make Sure ((index of selected item)-(Value User put in for Numberdigit value for move up))>=0
                     '1. If item index = 2 and moveup value of 2 or less is keyed - underflow - will attempt to place item index -1 or less which is invalid
                     '2. If item index = 2 and the moveup value 1 is keyed - item will be placed before item #1 which is a valid operation
-                    If (ListBoxPDFFilesInProject.SelectedIndex + 1 - IntegerNumberDigits) <= 0 Then
+                    If (ListBoxPDFFilesInProject.SelectedIndex + 1 - ShiftPositionValue) <= 0 Then
                         ' This is reached when the amount keyed is greater than the selected
                         ' index, and the list is left unchanged. Example: index 3 allows moves up
                         ' of 1 to 3, while 4 gives 3 + 1 - 4 = 0 and lands here.
                         MessageBox.Show("ERROR - Attempting to Move Selected PDF File to Position Before Beginning of List", "ezBates", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
                     Else 'Move it around
                         'Move up number of lines keyed in
-                        For ItemSelected = 1 To IntegerNumberDigits Step 1
+                        For ItemSelected = 1 To ShiftPositionValue Step 1
                             'Make a copy of the item above the base index item, insert it below base index item, remove the original
                             'The overall index value of the moved item remains the same while the index value of the item it is moved in front of is -1
                             '       ... Base Item Index 1 in list with "Index Base = 3" will never move up in list more than 2 items
@@ -324,19 +324,19 @@ Partial Public Class FormMain
                             ListBoxPDFFilesInProject.Items.RemoveAt(IndexBase - ItemSelected + 2)
                         Next ItemSelected
                     End If
-                ElseIf IntegerNumberDigits < 0 Then 'item moved down
+                ElseIf ShiftPositionValue < 0 Then 'item moved down
                     'Make Sure ((index of selected item)-(Value User put in for Numberdigit value for move down))>Items.Count
                     '1. If item index = Items.Count-1 (for index starting at 0) and moveup value of 2 or more is keyed - overflow - will attempt to place item index Items.Count++ or higher which is invalid
                     '2. If item index = Items.Count-2 and the movedown value 2 or less is keyed - item will be placed before item #1 which is a valid operation
-                    If (ListBoxPDFFilesInProject.SelectedIndex + 1 - IntegerNumberDigits) > ListBoxPDFFilesInProject.Items.Count Then
-                        ' A negative amount makes 1 - IntegerNumberDigits a forward distance.
+                    If (ListBoxPDFFilesInProject.SelectedIndex + 1 - ShiftPositionValue) > ListBoxPDFFilesInProject.Items.Count Then
+                        ' A negative amount makes 1 - ShiftPositionValue a forward distance.
                         ' Example: with 4 items and index 0, keying -3 gives 0 + 1 + 3 = 4, which
                         ' is allowed and ends at index 3. Keying -4 gives 5 and lands here,
                         ' leaving the list unchanged.
                         MessageBox.Show("ERROR - Attempting to Move Selected PDF File to Position After End of List", "ezBates", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
                     Else 'Move it around
                         'Move down the list the number of lines keyed in
-                        For ItemSelected = 1 To -IntegerNumberDigits Step 1
+                        For ItemSelected = 1 To -ShiftPositionValue Step 1
                             'Make a copy of the item below the base index item, insert it above base index item, remove the original
                             'The overall index value of the moved item remains the same while the index value of the item it is moved in front of is -1
                             ListBoxPDFFilesInProject.Items.Insert(IndexBase + ItemSelected + 1, ListBoxPDFFilesInProject.Items(IndexBase + ItemSelected - 1))
@@ -350,7 +350,7 @@ Partial Public Class FormMain
                 End If
 
             End If
-            ComboBoxNumberFieldDigits.Text = JunkInteger
+            ComboBoxNumberFieldDigits.Text = SavedNumberFieldDigits
         End If
         ' Clearing the selection raises SelectedIndexChanged again, and the -1 guard makes that
         ' nested call do nothing. Because the list is left unselected, clicking the same file
@@ -360,7 +360,6 @@ Partial Public Class FormMain
 
     'Save Clean Copy of Merged PDF Files
     Private Sub SaveCleanCopyOfMergedPDFFilesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveCleanCopyOfMergedPDFFilesToolStripMenuItem.Click
-        Dim JunkString(1) As String
         Dim PDFDestFileName As String
         Dim PDFSourceFileName As String
         Dim PDFNextSourceFileName As String
@@ -383,7 +382,7 @@ Partial Public Class FormMain
             SaveFileDialog1.Filter = "pdf files (*.pdf)|*.pdf|All files (*.*)|*.*"
             If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
                 'User has selected an output file
-                Dim PDFDestinationStream As New EO.Pdf.PdfDocument
+                Dim PDFDestinationStream As EO.Pdf.PdfDocument
                 'Setup progress bar
                 ProgressBar1.Minimum = 0
                 ProgressBar1.Maximum = ListBoxPDFFilesInProject.Items.Count + 1
@@ -393,14 +392,14 @@ Partial Public Class FormMain
                 If ListBoxPDFFilesInProject.Items.Count = 1 Then
                     'Only One Scanned Sheet in Project
                     ProgressBar1.PerformStep()
-                    Dim PDFSourceStream As New EO.Pdf.PdfDocument
+                    Dim PDFSourceStream As EO.Pdf.PdfDocument
                     PDFSourceFileName = CStr(ListBoxPDFFilesInProject.Items(0))
                     PDFSourceStream = New EO.Pdf.PdfDocument(PDFSourceFileName)
                     PDFDestinationStream = EO.Pdf.PdfDocument.Merge(New EO.Pdf.PdfDocument() {PDFSourceStream})
                 Else
                     'Multiple Scanned Sheets in Project - Start With the First, Then Add Each Following File
                     ProgressBar1.PerformStep()
-                    Dim PDFSourceStream As New EO.Pdf.PdfDocument
+                    Dim PDFSourceStream As EO.Pdf.PdfDocument
                     PDFSourceFileName = CStr(ListBoxPDFFilesInProject.Items(0))
                     PDFSourceStream = New EO.Pdf.PdfDocument(PDFSourceFileName)
                     PDFDestinationStream = EO.Pdf.PdfDocument.Merge(New EO.Pdf.PdfDocument() {PDFSourceStream})
@@ -439,7 +438,7 @@ Partial Public Class FormMain
                 ProgressBar1.Value = 0
                 ProgressBar1.Visible = False
                 'Show Message Box Holding Total Page Conversion
-                MessageBox.Show(CStr(TotalPagesInPDFFile) & " Pages Stored As A Clean Copy Of Merged PDF Files In " & Chr(13) & Chr(10) & OutputFileName)
+                MessageBox.Show(CStr(TotalPagesInPDFFile) & " Pages Stored As A Clean Copy Of Merged PDF Files In " & vbCrLf & OutputFileName)
             End If
         End If
 
@@ -447,7 +446,6 @@ Partial Public Class FormMain
 
     'Save Project as New PDF File
     Private Sub ButtonSaveProjectAsNewPDFFile_Click(sender As Object, e As EventArgs) Handles ButtonSaveProjectAsNewPDFFile.Click
-        Dim JunkString(1) As String
         Dim PDFDestFileName As String
         Dim PDFSourceFileName As String
         Dim PDFNextSourceFileName As String
@@ -493,18 +491,18 @@ Partial Public Class FormMain
                 ProgressBar1.Visible = True
                 ProgressBar1.PerformStep()
                 'Initialize and merge the files selected by user
-                Dim PDFDestinationStream As New EO.Pdf.PdfDocument
+                Dim PDFDestinationStream As EO.Pdf.PdfDocument
                 If ListBoxPDFFilesInProject.Items.Count = 1 Then
                     'Only One Scanned Sheet in Project
                     ProgressBar1.PerformStep()
-                    Dim PDFSourceStream As New EO.Pdf.PdfDocument
+                    Dim PDFSourceStream As EO.Pdf.PdfDocument
                     PDFSourceFileName = CStr(ListBoxPDFFilesInProject.Items(0))
                     PDFSourceStream = New EO.Pdf.PdfDocument(PDFSourceFileName)
                     PDFDestinationStream = EO.Pdf.PdfDocument.Merge(New EO.Pdf.PdfDocument() {PDFSourceStream})
                 Else
                     'Multiple Scanned Sheets in Project - Start With the First, Then Add Each Following File
                     ProgressBar1.PerformStep()
-                    Dim PDFSourceStream As New EO.Pdf.PdfDocument
+                    Dim PDFSourceStream As EO.Pdf.PdfDocument
                     PDFSourceFileName = CStr(ListBoxPDFFilesInProject.Items(0))
                     PDFSourceStream = New EO.Pdf.PdfDocument(PDFSourceFileName)
                     PDFDestinationStream = EO.Pdf.PdfDocument.Merge(New EO.Pdf.PdfDocument() {PDFSourceStream})
@@ -583,7 +581,7 @@ Partial Public Class FormMain
                 ProgressBar1.Value = ProgressBar1.Minimum
                 ProgressBar1.Visible = False
                 'Show Message Box Holding Total Page Conversion
-                MessageBox.Show(CStr(TotalPagesInPDFFile) & " Pages Numbered And Stored As Merged PDF File In " & Chr(13) & Chr(10) & OutputFileName)
+                MessageBox.Show(CStr(TotalPagesInPDFFile) & " Pages Numbered And Stored As Merged PDF File In " & vbCrLf & OutputFileName)
             End If
         End If
 
