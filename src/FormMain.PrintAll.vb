@@ -148,8 +148,8 @@ Partial Public Class FormMain
                         LabelsSpaceBetween = 10
                         'CALCULATE BEGIN ROW AND COLUMN FROM NUMBER OF LABELS
                         TempString = Microsoft.VisualBasic.Left(MaskedTextBoxInchesFromBottom.Text, 2)
-                        OutputString = Trim(TempString)
-                        LabelNumber = CInt(OutputString)
+                        TempString2 = Trim(TempString)
+                        LabelNumber = CInt(TempString2)
                         'Most important formulae on this page - use to indexing your laser page
                         LabelRowNumber = 1 + ((LabelNumber - 1) \ LabelColumns)
                         ' With 3 columns, label 7 gives row 1 + 6 \ 3 = 3 and column 7 - 6 = 1.
@@ -178,8 +178,8 @@ Partial Public Class FormMain
                         LabelsSpaceBetween = 10
                         'CALCULATE BEGIN ROW AND COLUMN FROM NUMBER OF LABELS
                         TempString = Microsoft.VisualBasic.Left(MaskedTextBoxInchesFromBottom.Text, 2)
-                        OutputString = Trim(TempString)
-                        LabelNumber = CInt(OutputString)
+                        TempString2 = Trim(TempString)
+                        LabelNumber = CInt(TempString2)
                         'Most important formulae on this page - use to indexing your laser page
                         LabelColumnNumber = 1 + ((LabelNumber - 1) \ LabelRows)
                         ' With 10 rows, label 15 gives column 1 + 14 \ 10 = 2 and row 15 - 10 = 5.
@@ -370,8 +370,8 @@ Partial Public Class FormMain
                         LabelsSpaceBetween = 10
                         'CALCULATE BEGIN ROW AND COLUMN FROM NUMBER OF LABELS
                         TempString = Microsoft.VisualBasic.Left(MaskedTextBoxInchesFromBottom.Text, 2)
-                        OutputString = Trim(TempString)
-                        LabelNumber = CInt(OutputString)
+                        TempString2 = Trim(TempString)
+                        LabelNumber = CInt(TempString2)
                         'Most important formulae on this page - use to indexing your laser page
                         LabelRowNumber = 1 + ((LabelNumber - 1) \ LabelColumns)
                         LabelColumnNumber = LabelNumber - ((LabelRowNumber - 1) * LabelColumns)
@@ -399,8 +399,8 @@ Partial Public Class FormMain
                         LabelsSpaceBetween = 10
                         'CALCULATE BEGIN ROW AND COLUMN FROM NUMBER OF LABELS
                         TempString = Microsoft.VisualBasic.Left(MaskedTextBoxInchesFromBottom.Text, 2)
-                        OutputString = Trim(TempString)
-                        LabelNumber = CInt(OutputString)
+                        TempString2 = Trim(TempString)
+                        LabelNumber = CInt(TempString2)
                         'Most important formulae on this page - use to indexing your laser page
                         LabelColumnNumber = 1 + ((LabelNumber - 1) \ LabelRows)
                         LabelRowNumber = LabelNumber - ((LabelColumnNumber - 1) * LabelRows)
@@ -542,16 +542,16 @@ Partial Public Class FormMain
         TopMargin = CInt(e.PageSettings.HardMarginY)
         'NEED TO SHIFT X EACH TIME TO DRAW ACROSS PRINTABLE PAGE
         'CALCS GET SMALLER BY LEFTMARGIN FACTOR
-        Drawpoint.X = Convert.ToSingle((LabelColumnNumber * LabelsSpaceBetween _
+        Drawpoint.X = (LabelColumnNumber * LabelsSpaceBetween _
             + ((LabelColumnNumber - 1) * LabelWidthInPixels) _
             + ((LabelWidthInPixels - TextWidth) / 2.0)) _
-            - LeftMargin)
+            - LeftMargin
         ' Column n has n gaps of LabelsSpaceBetween and n - 1 label widths to its left, and the
         ' text is centred in its label. Rows begin 50 units down. For small labels at column 2,
         ' row 3, with text 75 wide: X = 50 + 175 + 50 = 275 and Y = 50 + 100 + 25 = 175. Each is
         ' then reduced by its hard margin, and Y also by half the font height.
-        Drawpoint.Y = Convert.ToSingle(((50 + ((LabelRowNumber - 1) * LabelHeightInPixels)) + ((LabelHeightInPixels) / 2.0) - (FontHeightPrinter / 2.0F)) _
-            - TopMargin)
+        Drawpoint.Y = ((50 + ((LabelRowNumber - 1) * LabelHeightInPixels)) + ((LabelHeightInPixels) / 2.0) - (FontHeightPrinter / 2.0F)) _
+            - TopMargin
         e.Graphics.DrawString(OutputString, Drawfont, brush, Drawpoint)
         brush.Dispose()
 
